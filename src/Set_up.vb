@@ -1,0 +1,3 @@
+Public Class Set_up
+
+End Class
