@@ -55,7 +55,7 @@ Public Class Welcome
             Directory.CreateDirectory("C:\MainRegistry")
         End If
         Dim dataRegistry_Username As New StreamWriter("C:\MainRegistry\DataRegistry", True)
-        dataRegistry_Username.Write(TextBox1.ToString & ",BetaName" & Date.Now.ToString("yyyy/MM/dd") & 0)
+        dataRegistry_Username.Write(TextBox1.Text & ",BetaName" & Date.Now.ToString("yyyy/MM/dd") & 0)
         dataRegistry_Username.Close()
 
 

@@ -52,4 +52,26 @@ Public Class WelcomeTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DoneAppendsThePasswordRecord()
+        Dim before = Directory.GetCurrentDirectory()
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Directory.SetCurrentDirectory(folder)
+        Try
+            Using welcome As New Welcome()
+                welcome.Show()
+                welcome.TextBox1.Text = "pw1"
+                welcome.ButScr2.PerformClick()
+                Dim record = "pw1,BetaName" & Date.Now.ToString("yyyy/MM/dd") & "0"
+                Assert.Equal(record, File.ReadAllText("C:\MainRegistry\DataRegistry"))
+                welcome.ButScr2.PerformClick()
+                Assert.Equal(record & record, File.ReadAllText("C:\MainRegistry\DataRegistry"))
+            End Using
+        Finally
+            Directory.SetCurrentDirectory(before)
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
 End Class
