@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Security.Cryptography
 
 Public Class Welcome
     Private Sub Label1_Click(sender As Object, e As EventArgs)
@@ -51,11 +52,16 @@ Public Class Welcome
 
     Private Sub ButScr2_Click(sender As Object, e As EventArgs) Handles ButScr2.Click
 
+        If TxtboxScr2_pass.Text <> TxtboxScr2_confpass.Text Then
+            TxtScr2_passnomatch.Visible = True
+            Exit Sub
+        End If
         If Not Directory.Exists("C:\MainRegistry") Then
             Directory.CreateDirectory("C:\MainRegistry")
         End If
         Dim dataRegistry_Username As New StreamWriter("C:\MainRegistry\DataRegistry", True)
-        dataRegistry_Username.Write(TextBox1.Text & ",BetaName" & Date.Now.ToString("yyyy/MM/dd") & 0)
+        Dim passwordHash As New Rfc2898DeriveBytes(TextBox1.Text, 16, 100000, HashAlgorithmName.SHA256)
+        dataRegistry_Username.WriteLine(Convert.ToBase64String(passwordHash.Salt) & ":" & Convert.ToBase64String(passwordHash.GetBytes(32)) & ",BetaName" & Date.Now.ToString("yyyy/MM/dd") & 0)
         dataRegistry_Username.Close()
 
 

@@ -43,31 +43,47 @@ Public Class WelcomeTests
     End Sub
 
     <Fact>
-    Public Sub TypingASetUpPasswordHidesTheMismatchNote()
-        Using welcome As New Welcome()
-            welcome.Show()
-            welcome.TxtScr2_passnomatch.Visible = True
-            welcome.TxtboxScr2_pass.Text = "pw1"
-            Assert.False(welcome.TxtScr2_passnomatch.Visible)
-        End Using
+    Public Sub MismatchedSetUpPasswordsShowTheNoteUntilRetyped()
+        InTempWorkingFolder(Sub()
+                                Using welcome As New Welcome()
+                                    welcome.Show()
+                                    welcome.TxtboxScr2_pass.Text = "pw1"
+                                    welcome.TxtboxScr2_confpass.Text = "pw2"
+                                    welcome.ButScr2.PerformClick()
+                                    Assert.True(welcome.TxtScr2_passnomatch.Visible)
+                                    Assert.False(File.Exists("C:\MainRegistry\DataRegistry"))
+                                    welcome.TxtboxScr2_pass.Text = "pw2"
+                                    Assert.False(welcome.TxtScr2_passnomatch.Visible)
+                                End Using
+                            End Sub)
     End Sub
 
     <Fact>
-    Public Sub DoneAppendsThePasswordRecord()
+    Public Sub DoneAppendsAHashedPasswordRecordPerClick()
+        InTempWorkingFolder(Sub()
+                                Using welcome As New Welcome()
+                                    welcome.Show()
+                                    welcome.TextBox1.Text = "pw1"
+                                    welcome.ButScr2.PerformClick()
+                                    welcome.ButScr2.PerformClick()
+                                End Using
+                                Dim records = File.ReadAllLines("C:\MainRegistry\DataRegistry")
+                                Assert.Equal(2, records.Length)
+                                Dim fields = records(0).Split(","c)
+                                Assert.Equal("BetaName" & Date.Now.ToString("yyyy/MM/dd") & "0", fields(1))
+                                Dim saltAndHash = fields(0).Split(":"c)
+                                Dim expected As New Rfc2898DeriveBytes("pw1", Convert.FromBase64String(saltAndHash(0)), 100000, HashAlgorithmName.SHA256)
+                                Assert.Equal(Convert.ToBase64String(expected.GetBytes(32)), saltAndHash(1))
+                            End Sub)
+    End Sub
+
+    Private Shared Sub InTempWorkingFolder(job As Action)
         Dim before = Directory.GetCurrentDirectory()
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Directory.SetCurrentDirectory(folder)
         Try
-            Using welcome As New Welcome()
-                welcome.Show()
-                welcome.TextBox1.Text = "pw1"
-                welcome.ButScr2.PerformClick()
-                Dim record = "pw1,BetaName" & Date.Now.ToString("yyyy/MM/dd") & "0"
-                Assert.Equal(record, File.ReadAllText("C:\MainRegistry\DataRegistry"))
-                welcome.ButScr2.PerformClick()
-                Assert.Equal(record & record, File.ReadAllText("C:\MainRegistry\DataRegistry"))
-            End Using
+            job()
         Finally
             Directory.SetCurrentDirectory(before)
             Directory.Delete(folder, True)
