@@ -237,7 +237,7 @@ Public Class Welcome
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
 
-        If TextBox1.Text.ToString = "" Then
+        If TextBox1.Text = "" Then
             Label7.Visible = True
         Else
             Label7.Visible = False
