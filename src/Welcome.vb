@@ -44,7 +44,7 @@ Public Class Welcome
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButScr1.Click
+    Private Sub ButScr1_Click(sender As Object, e As EventArgs) Handles ButScr1.Click
 
         Set_up.Show()
 
